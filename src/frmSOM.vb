@@ -85,34 +85,44 @@ Public Class frmSOM
         Dim Data() As String
         Dim Row As Double()
         Dim i As Integer
+        Dim newHeader() As String
+        Dim newDimensions As Integer
+        Dim newLabels As New List(Of String)
+        Dim newPatterns As New List(Of Double())
 
         sr = IO.File.OpenText(FileName)
 
-        ' On an empty file ReadLine returns Nothing and Split throws before the lists are cleared,
-        ' so the previously loaded data stays in place.
-        header = sr.ReadLine.Split(","c)
-        ' The first column holds the label and the rest are numeric. A header "Name,A,B,C" gives
-        ' dimensions = 3. Any later Initialise sizes the weights from this value.
-        dimensions = header.Length - 1
+        Try
+            ' On an empty file ReadLine returns Nothing and Split throws. The file is read into new
+            ' lists first, so when any line throws, the previously loaded data stays in place.
+            newHeader = sr.ReadLine.Split(","c)
+            ' The first column holds the label and the rest are numeric. A header "Name,A,B,C" gives
+            ' dimensions = 3. Any later Initialise sizes the weights from this value.
+            newDimensions = newHeader.Length - 1
 
+            Do Until sr.EndOfStream
+                Data = sr.ReadLine.Split(","c)
+                newLabels.Add(Data(0))
+                ReDim Row(newDimensions - 1)
+                For i = 0 To newDimensions - 1
+                    ' Parsing with en-US means "." is always the decimal separator, whatever the
+                    ' machine locale. A row with fewer than dimensions + 1 fields throws, and extra
+                    ' fields are ignored.
+                    Row(i) = Double.Parse(Data(i + 1), System.Globalization.CultureInfo.GetCultureInfo("en-US"))
+                Next
+                newPatterns.Add(Row)
+
+            Loop
+        Finally
+            sr.Close()
+        End Try
+
+        header = newHeader
+        dimensions = newDimensions
         patterns.Clear()
         labels.Clear()
-
-        Do Until sr.EndOfStream
-            Data = sr.ReadLine.Split(","c)
-            labels.Add(Data(0))
-            ReDim Row(dimensions - 1)
-            For i = 0 To dimensions - 1
-                ' Parsing with en-US means "." is always the decimal separator, whatever the
-                ' machine locale. A row with fewer than dimensions + 1 fields throws, and extra
-                ' fields are ignored.
-                Row(i) = Double.Parse(Data(i + 1), System.Globalization.CultureInfo.GetCultureInfo("en-US"))
-            Next
-            patterns.Add(Row)
-
-        Loop
-
-        sr.Close()
+        patterns.AddRange(newPatterns)
+        labels.AddRange(newLabels)
 
     End Sub
 
@@ -193,7 +203,7 @@ Public Class frmSOM
 
     Private Sub btnLoadData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadData.Click
         Try
-            ofdMain.ShowDialog()
+            If ofdMain.ShowDialog() <> DialogResult.OK Then Exit Sub
             LoadData(ofdMain.FileName.ToString)
             ShowData()
         Catch ex As Exception
