@@ -204,7 +204,7 @@ Public Class frmSOM
     Private Sub btnLoadData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadData.Click
         Try
             If ofdMain.ShowDialog() <> DialogResult.OK Then Exit Sub
-            LoadData(ofdMain.FileName.ToString)
+            LoadData(ofdMain.FileName)
             ShowData()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -444,20 +444,14 @@ Public Class frmSOM
     Private Sub Predict()
         Dim x, i, j As Integer
         Dim winnerNeuron As Neuron
-        ' These locals shadow the fields, so this loop leaves the highlight tracking used by
-        ' Winner untouched.
-        Dim winX, winY As Integer
         ' The grid is fixed at 4x4 to cover the largest map. On smaller maps the extra cells stay
         ' Nothing, and writing Nothing clears those labels.
         Dim lst As String(,) = New String(3, 3) {}
         For x = 0 To patterns.Count - 1
-            Dim pattern As Double() = patterns(x)
-            winnerNeuron = Winner(pattern)
-            winX = winnerNeuron.X
-            winY = winnerNeuron.Y
+            winnerNeuron = Winner(patterns(x))
             ' Spaces are stripped from each label. Records with the same winner are stacked one
             ' per line.
-            lst(winX, winY) &= labels(x).Replace(" ", "") & vbCrLf
+            lst(winnerNeuron.X, winnerNeuron.Y) &= labels(x).Replace(" ", "") & vbCrLf
         Next
 
         For i = 0 To 3
