@@ -20,9 +20,8 @@ Public Class frmSOM
     '#### Self Explanatory ####
 
     Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        ' Character 27 is Esc. The form receives it before the focused control because KeyPreview
-        ' is True.
-        If Asc(e.KeyChar) = 27 Then
+        ' The form receives Esc before the focused control because KeyPreview is True.
+        If Asc(e.KeyChar) = Keys.Escape Then
             bStop = True
         End If
     End Sub
