@@ -19,7 +19,7 @@ Public Class frmSOM
 
     '#### Self Explanatory ####
 
-    Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub frmSOM_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' The form receives Esc before the focused control because KeyPreview is True.
         If Asc(e.KeyChar) = Keys.Escape Then
             bStop = True
@@ -28,7 +28,7 @@ Public Class frmSOM
 
     '#### Form load - Set default map size to 4x4 ####
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmSOM_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Setting SelectedIndex raises SelectedIndexChanged, which calls Initialise while
         ' dimensions is still 0. This gives every node an empty weight array, and Distance would
         ' then index past it, so Initialise must run again after data is loaded.
@@ -463,7 +463,7 @@ Public Class frmSOM
     End Sub
 
     Private Function GetWinner(ByVal pattern As Double()) As Neuron
-        Dim x As Neuron = Nothing
+        Dim bestNeuron As Neuron = Nothing
         Dim d As Double
         Dim bestDistance As Double = Double.MaxValue
         Dim i, j As Integer
@@ -473,13 +473,13 @@ Public Class frmSOM
                 d = Distance(pattern, outputs(i, j).Weights)
                 If d < bestDistance Then
                     bestDistance = d
-                    x = outputs(i, j)
+                    bestNeuron = outputs(i, j)
                 End If
             Next
         Next
 
 
-        Return x
+        Return bestNeuron
     End Function
 
     Private Sub cboMap_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboMap.SelectedIndexChanged
