@@ -1,4 +1,4 @@
-'#### One test a job of the window frmSOM, driven through its controls, and the rules of Neuron ####
+'#### Tests of the window frmSOM, driven through its controls, and of the rules of Neuron ####
 Public Class SOMTests
     Private Const Food As String = "Name,A,B,C" & vbLf & "Apple,1,2,3" & vbLf & "Pear,1.1,2.1,2.9" & vbLf &
         "Plum,0.9,1.9,3.1" & vbLf & "Beef,10,20,1" & vbLf & "Pork,11,19,1.2" & vbLf & "Lamb,10.5,21,0.9"
